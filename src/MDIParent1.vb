@@ -34,6 +34,7 @@ Public Class MDIParent1
             m_ChildFormNumber += 1
             ChildForm.Text = "Booting"
             ChildForm.Show()
+            ToolStrip1.Visible = True
         End If
 
     End Sub
