@@ -31,7 +31,7 @@ Partial Class MDIParent1
         Me.ProgramsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.AccessoriesToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.noteapp = New System.Windows.Forms.ToolStripMenuItem()
-        Me.LolappToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.WebBrowserToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
         Me.FileManagerToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.AdSponsersToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
@@ -52,7 +52,7 @@ Partial Class MDIParent1
         Me.NotifyIcon1 = New System.Windows.Forms.NotifyIcon(Me.components)
         Me.ContextMenuStrip1 = New System.Windows.Forms.ContextMenuStrip(Me.components)
         Me.ExitToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.RunCxToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.RunControlPanelToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.Taskbar.SuspendLayout()
         Me.ToolStrip1.SuspendLayout()
         Me.ContextMenuStrip1.SuspendLayout()
@@ -111,7 +111,7 @@ Partial Class MDIParent1
         '
         'AccessoriesToolStripMenuItem
         '
-        Me.AccessoriesToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.noteapp, Me.LolappToolStripMenuItem})
+        Me.AccessoriesToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.noteapp, Me.WebBrowserToolStripMenuItem})
         Me.AccessoriesToolStripMenuItem.Image = CType(resources.GetObject("AccessoriesToolStripMenuItem.Image"), System.Drawing.Image)
         Me.AccessoriesToolStripMenuItem.Name = "AccessoriesToolStripMenuItem"
         Me.AccessoriesToolStripMenuItem.Size = New System.Drawing.Size(142, 22)
@@ -124,12 +124,12 @@ Partial Class MDIParent1
         Me.noteapp.Size = New System.Drawing.Size(138, 22)
         Me.noteapp.Text = "Notepad"
         '
-        'LolappToolStripMenuItem
+        'WebBrowserToolStripMenuItem
         '
-        Me.LolappToolStripMenuItem.Image = CType(resources.GetObject("LolappToolStripMenuItem.Image"), System.Drawing.Image)
-        Me.LolappToolStripMenuItem.Name = "LolappToolStripMenuItem"
-        Me.LolappToolStripMenuItem.Size = New System.Drawing.Size(138, 22)
-        Me.LolappToolStripMenuItem.Text = Global.Microsoft.VisualBasic.ChrW(127) & "Web browser"
+        Me.WebBrowserToolStripMenuItem.Image = CType(resources.GetObject("WebBrowserToolStripMenuItem.Image"), System.Drawing.Image)
+        Me.WebBrowserToolStripMenuItem.Name = "WebBrowserToolStripMenuItem"
+        Me.WebBrowserToolStripMenuItem.Size = New System.Drawing.Size(138, 22)
+        Me.WebBrowserToolStripMenuItem.Text = Global.Microsoft.VisualBasic.ChrW(127) & "Web browser"
         '
         'ToolStripMenuItem1
         '
@@ -270,7 +270,7 @@ Partial Class MDIParent1
         '
         'ContextMenuStrip1
         '
-        Me.ContextMenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ExitToolStripMenuItem, Me.RunCxToolStripMenuItem})
+        Me.ContextMenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ExitToolStripMenuItem, Me.RunControlPanelToolStripMenuItem})
         Me.ContextMenuStrip1.Name = "ContextMenuStrip1"
         Me.ContextMenuStrip1.Size = New System.Drawing.Size(169, 70)
         '
@@ -280,11 +280,11 @@ Partial Class MDIParent1
         Me.ExitToolStripMenuItem.Size = New System.Drawing.Size(152, 22)
         Me.ExitToolStripMenuItem.Text = "Exit"
         '
-        'RunCxToolStripMenuItem
+        'RunControlPanelToolStripMenuItem
         '
-        Me.RunCxToolStripMenuItem.Name = "RunCxToolStripMenuItem"
-        Me.RunCxToolStripMenuItem.Size = New System.Drawing.Size(168, 22)
-        Me.RunCxToolStripMenuItem.Text = "Run control panel"
+        Me.RunControlPanelToolStripMenuItem.Name = "RunControlPanelToolStripMenuItem"
+        Me.RunControlPanelToolStripMenuItem.Size = New System.Drawing.Size(168, 22)
+        Me.RunControlPanelToolStripMenuItem.Text = "Run control panel"
         '
         'MDIParent1
         '
@@ -338,10 +338,10 @@ Partial Class MDIParent1
     Friend WithEvents FileManagerToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents AccessoriesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents noteapp As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents LolappToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents WebBrowserToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents NotifyIcon1 As System.Windows.Forms.NotifyIcon
     Friend WithEvents ContextMenuStrip1 As System.Windows.Forms.ContextMenuStrip
     Friend WithEvents ExitToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents RunCxToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RunControlPanelToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
 
 End Class

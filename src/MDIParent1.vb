@@ -129,7 +129,7 @@ Public Class MDIParent1
         ChildForm.Show()
     End Sub
 
-    Private Sub LolappToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles LolappToolStripMenuItem.Click
+    Private Sub WebBrowserToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles WebBrowserToolStripMenuItem.Click
         Dim ChildForm As New Form2
         ChildForm.MdiParent = Me
         m_ChildFormNumber += 1
@@ -141,7 +141,7 @@ Public Class MDIParent1
         Me.Close()
     End Sub
 
-    Private Sub RunCxToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles RunCxToolStripMenuItem.Click
+    Private Sub RunControlPanelToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles RunControlPanelToolStripMenuItem.Click
         Dim ChildForm As New ControlPanel
         ChildForm.MdiParent = Me
         ChildForm.Text = "Control Panel"

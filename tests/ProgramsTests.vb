@@ -16,7 +16,7 @@ Public Class ProgramsTests
     <Fact>
     Public Sub WebBrowserHoldsTheAddressBoxGoAndTheBrowser()
         Run(Sub(Parent)
-                Parent.LolappToolStripMenuItem.PerformClick()
+                Parent.WebBrowserToolStripMenuItem.PerformClick()
                 Dim Browser As Form2 = CType(Child(Parent, "Web Browser"), Form2)
                 Assert.Equal({Browser.WebBrowser1, Browser.Button1, Browser.TextBox1}, Browser.Controls.Cast(Of Control))
                 Assert.Same(Browser.Button1, Browser.AcceptButton)

@@ -57,7 +57,7 @@ Public Class SystemWindowsTests
     <Fact>
     Public Sub ControlPanelSavesWhetherTheNextStartHidesTheSimToolbar()
         Run(Sub(Parent)
-                Parent.RunCxToolStripMenuItem.PerformClick()
+                Parent.RunControlPanelToolStripMenuItem.PerformClick()
                 Parent.SettingsToolStripMenuItem.PerformClick()
                 Dim Panels As ControlPanel() = Parent.MdiChildren.OfType(Of ControlPanel).ToArray()
                 Assert.Equal(2, Panels.Length)
